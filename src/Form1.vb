@@ -151,7 +151,7 @@ Public Class Form1
         'Double clicking the icon brings the program into focus and hides the icon
         Me.Show()
         Me.WindowState = FormWindowState.Normal
-        icon1.Visible = False
+        icon2.Visible = False
     End Sub
 
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
@@ -272,6 +272,7 @@ Public Class Form1
     Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
         'Brings settings panel into focus and makes information to be non invisible
         Panel2.Visible = True
+        Panel2.BringToFront()
         Panel1.Visible = False
         Button6.Visible = False
         ' The checkbox is set from the marker file so that Apply, which deletes the file when the
