@@ -10,8 +10,9 @@ Public Class LinkTests
                 Dim links = {form.OnlineHelpToolStripMenuItem, form.RegisterFreeHereToolStripMenuItem, form.GoToObroNoWebsiteToDonateToolStripMenuItem,
                              form.ReportABugToolStripMenuItem, form.ComplimentToolStripMenuItem, form.MeVersionToolStripMenuItem, form.NtVersionToolStripMenuItem}
                 For i = 0 To links.Length - 1
+                    Dim calls = i + 1
                     links(i).PerformClick()
-                    Pump(5000, Function() Logged("xdg-open").Length > i)
+                    Pump(5000, Function() Logged("xdg-open").Length = calls)
                 Next
                 Pump(500)
                 Dim mail = "mailto:feedback@timer-app.example"
