@@ -128,15 +128,15 @@ Public Class Form1
             ' otherwise catch both cases. Log off ignores the Force box. -t 1 gives a one-second
             ' delay and -c supplies the message Windows displays.
             If rdoShutdown.Checked = True And chkforce.Checked = False Then
-                Process.Start("shutdown", " -s -t 1 -c Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER ")
+                Process.Start("shutdown", " -s -t 1 -c ""Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER"" ")
             ElseIf rdoShutdown.Checked = True And chkforce.Checked = True Then
-                Process.Start("shutdown", " -f -s -t 1 -c Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER")
+                Process.Start("shutdown", " -f -s -t 1 -c ""Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER""")
             ElseIf rdoLogOff.Checked = True Then
                 Process.Start("shutdown", " -l")
             ElseIf rdoRestart.Checked = True And chkforce.Checked = True Then
-                Process.Start("shutdown", " -f -r -t 1 -c Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER")
+                Process.Start("shutdown", " -f -r -t 1 -c ""Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER""")
             ElseIf rdoRestart.Checked = True Then
-                Process.Start("shutdown", " -r -t 1 -c Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER")
+                Process.Start("shutdown", " -r -t 1 -c ""Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER""")
             End If
         End If
 
@@ -323,6 +323,8 @@ Public Class Form1
                 Label15.Text = Format(nudHour.Value & ":" & nudMin.Value & ":" & nudSec.Value & " am", "")
             End If
         End If
+        ' Hour 12 and hour 0 show as 12 in the 12-hour form, so noon shows as "12:00:00 pm".
+        If nudHour.Value Mod 12 = 0 Then Label15.Text = 12 & Mid(Label15.Text, 2)
         'Sets the current time variables value to that of second + hour + minute
         'Result will be the time gotten in seconds only
         nsec = (Date.Now.Second)

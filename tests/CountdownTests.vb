@@ -15,14 +15,14 @@ Public Class CountdownTests
 
     <Fact>
     Public Sub Confirm_EndsInOneCallOfShutdownForTheChosenAction()
-        Expect(Function(form) form.rdoShutdown, False, "-s -t 1 -c Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER")
-        Expect(Function(form) form.rdoShutdown, True, "-f -s -t 1 -c Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER")
+        Expect(Function(form) form.rdoShutdown, False, "-s", "-t", "1", "-c", "Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER")
+        Expect(Function(form) form.rdoShutdown, True, "-f", "-s", "-t", "1", "-c", "Scheduled Shutdown in progress by SUPREME SHUTDOWN SCHEDULER")
         Expect(Function(form) form.rdoLogOff, False, "-l")
-        Expect(Function(form) form.rdoRestart, False, "-r -t 1 -c Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER")
-        Expect(Function(form) form.rdoRestart, True, "-f -r -t 1 -c Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER")
+        Expect(Function(form) form.rdoRestart, False, "-r", "-t", "1", "-c", "Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER")
+        Expect(Function(form) form.rdoRestart, True, "-f", "-r", "-t", "1", "-c", "Scheduled Restart in progress by SUPREME SHUTDOWN SCHEDULER")
     End Sub
 
-    Private Sub Expect(ByVal action As Func(Of Form1, RadioButton), ByVal force As Boolean, ByVal arguments As String)
+    Private Sub Expect(ByVal action As Func(Of Form1, RadioButton), ByVal force As Boolean, ByVal ParamArray arguments As String())
         IO.File.Delete("shutdown.log")
         Run(Sub(form)
                 action(form).Checked = True
@@ -31,7 +31,7 @@ Public Class CountdownTests
                 form.Button2.PerformClick()
                 Pump(9000, Function() Logged("shutdown").Length > 0)
                 Pump(1500)
-                Assert.Equal({arguments}, Logged("shutdown"))
+                Assert.Equal({String.Join(vbTab, arguments)}, Logged("shutdown"))
             End Sub)
     End Sub
 
