@@ -302,25 +302,25 @@ Public Class Form1
             ' Minutes and seconds below 10 get a leading zero, so hour 14, minute 5, second 7
             ' shows as "2:05:07 pm".
             If nudMin.Value <= 9 And nudSec.Value <= 9 Then
-                Label15.Text = Format((nudHour.Value - 12) & ":" & 0 & nudMin.Value & ":" & 0 & nudSec.Value & " pm", "")
+                Label15.Text = (nudHour.Value - 12) & ":" & 0 & nudMin.Value & ":" & 0 & nudSec.Value & " pm"
             ElseIf nudMin.Value <= 9 Then
-                Label15.Text = Format((nudHour.Value - 12) & ":" & 0 & nudMin.Value & ":" & nudSec.Value & " pm", "")
+                Label15.Text = (nudHour.Value - 12) & ":" & 0 & nudMin.Value & ":" & nudSec.Value & " pm"
             ElseIf nudSec.Value <= 9 Then
-                Label15.Text = Format((nudHour.Value - 12) & ":" & nudMin.Value & ":" & 0 & nudSec.Value & " pm", "")
+                Label15.Text = (nudHour.Value - 12) & ":" & nudMin.Value & ":" & 0 & nudSec.Value & " pm"
             Else
-                Label15.Text = Format((nudHour.Value - 12) & ":" & nudMin.Value & ":" & nudSec.Value & " pm", "")
+                Label15.Text = (nudHour.Value - 12) & ":" & nudMin.Value & ":" & nudSec.Value & " pm"
             End If
         End If
         'Ensures that the colon form's to display time is always there and another 0 if needed(For AM time, 1 - 11 hours)
         If nudHour.Value < 12 Then
             If nudMin.Value <= 9 And nudSec.Value <= 9 Then
-                Label15.Text = Format(nudHour.Value & ":" & 0 & nudMin.Value & ":" & 0 & nudSec.Value & " am", "")
+                Label15.Text = nudHour.Value & ":" & 0 & nudMin.Value & ":" & 0 & nudSec.Value & " am"
             ElseIf nudMin.Value <= 9 Then
-                Label15.Text = Format(nudHour.Value & ":" & 0 & nudMin.Value & ":" & nudSec.Value & " am", "")
+                Label15.Text = nudHour.Value & ":" & 0 & nudMin.Value & ":" & nudSec.Value & " am"
             ElseIf nudSec.Value <= 9 Then
-                Label15.Text = Format(nudHour.Value & ":" & nudMin.Value & ":" & 0 & nudSec.Value & " am", "")
+                Label15.Text = nudHour.Value & ":" & nudMin.Value & ":" & 0 & nudSec.Value & " am"
             Else
-                Label15.Text = Format(nudHour.Value & ":" & nudMin.Value & ":" & nudSec.Value & " am", "")
+                Label15.Text = nudHour.Value & ":" & nudMin.Value & ":" & nudSec.Value & " am"
             End If
         End If
         ' Hour 12 and hour 0 show as 12 in the 12-hour form, so noon shows as "12:00:00 pm".
