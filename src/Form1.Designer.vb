@@ -61,8 +61,8 @@ Partial Class Form1
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProgramHelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OnlineHelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RegisterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RegisterFreeHereToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DonateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DonateViaPayPalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GoToObroNoWebsiteToDonateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContactMeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -410,7 +410,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.RegisterToolStripMenuItem, Me.ContactMeToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.DonateToolStripMenuItem, Me.ContactMeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(285, 24)
@@ -455,18 +455,18 @@ Partial Class Form1
         Me.OnlineHelpToolStripMenuItem.Size = New System.Drawing.Size(148, 22)
         Me.OnlineHelpToolStripMenuItem.Text = "Online Help"
         '
-        'RegisterToolStripMenuItem
+        'DonateToolStripMenuItem
         '
-        Me.RegisterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RegisterFreeHereToolStripMenuItem, Me.GoToObroNoWebsiteToDonateToolStripMenuItem})
-        Me.RegisterToolStripMenuItem.Name = "RegisterToolStripMenuItem"
-        Me.RegisterToolStripMenuItem.Size = New System.Drawing.Size(54, 20)
-        Me.RegisterToolStripMenuItem.Text = "Donate"
+        Me.DonateToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DonateViaPayPalToolStripMenuItem, Me.GoToObroNoWebsiteToDonateToolStripMenuItem})
+        Me.DonateToolStripMenuItem.Name = "DonateToolStripMenuItem"
+        Me.DonateToolStripMenuItem.Size = New System.Drawing.Size(54, 20)
+        Me.DonateToolStripMenuItem.Text = "Donate"
         '
-        'RegisterFreeHereToolStripMenuItem
+        'DonateViaPayPalToolStripMenuItem
         '
-        Me.RegisterFreeHereToolStripMenuItem.Name = "RegisterFreeHereToolStripMenuItem"
-        Me.RegisterFreeHereToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
-        Me.RegisterFreeHereToolStripMenuItem.Text = "Donate via PayPal"
+        Me.DonateViaPayPalToolStripMenuItem.Name = "DonateViaPayPalToolStripMenuItem"
+        Me.DonateViaPayPalToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.DonateViaPayPalToolStripMenuItem.Text = "Donate via PayPal"
         '
         'GoToObroNoWebsiteToDonateToolStripMenuItem
         '
@@ -741,10 +741,10 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ProgramHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OnlineHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RegisterFreeHereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DonateViaPayPalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -417,7 +417,7 @@ Public Class Form1
         Dialog1.Show() 'Opens the Tutorial
     End Sub
 
-    Private Sub RegisterFreeHereToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterFreeHereToolStripMenuItem.Click
+    Private Sub DonateViaPayPalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DonateViaPayPalToolStripMenuItem.Click
         Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_xclick&business=feedback%40timer-app%2eexample&item_name=Timer%20App&amount=3%2e00&no_shipping=0&no_note=1&tax=0&currency_code=AUD&lc=AU&bn=PP%2dDonationsBF&charset=UTF%2d8") 'Opens the PayPal Donation page
     End Sub
 

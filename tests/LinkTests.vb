@@ -7,7 +7,7 @@ Public Class LinkTests
     <Fact>
     Public Sub EachMenuLink_HandsItsAddressToTheBrowserOrMailClientOnce()
         Run(Sub(form)
-                Dim links = {form.OnlineHelpToolStripMenuItem, form.RegisterFreeHereToolStripMenuItem, form.GoToObroNoWebsiteToDonateToolStripMenuItem,
+                Dim links = {form.OnlineHelpToolStripMenuItem, form.DonateViaPayPalToolStripMenuItem, form.GoToObroNoWebsiteToDonateToolStripMenuItem,
                              form.ReportABugToolStripMenuItem, form.ComplimentToolStripMenuItem, form.MeVersionToolStripMenuItem, form.NtVersionToolStripMenuItem}
                 For i = 0 To links.Length - 1
                     Dim calls = i + 1
