@@ -12,12 +12,8 @@ Public Class Form1
     Dim time As Integer 'Sets the amount of times required by Timer3 and it's process about icons
     Dim at As Integer 'Sets the amount of times for an action to be made to the current time variable in Timer2's action
 
-    Dim b As Integer 'sets the time for Timer3's actions
+    Dim blinks As Integer 'sets the time for Timer3's actions
     Dim min As Boolean 'sets the boolean value for the minamization process of the application Dialog1
-    'Supreme Schedules actions
-    Dim ts As TimeSpan
-
-    Dim a As Integer
 
     'Timer1's variables, they are used to check if a process has occured and convert it to seconds
     Dim nhour As Integer
@@ -156,10 +152,10 @@ Public Class Form1
 
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         'When Timer3 ticks, it will show icon 1 and icon 2 switches when it ticks
-        b = b + 1
+        blinks = blinks + 1
         ' Odd and even ticks of the one-second Timer3 swap which tray icon is visible, which makes
         ' the icon blink.
-        If b Mod 2 = 0 Then
+        If blinks Mod 2 = 0 Then
             icon1.Visible = False
             icon2.Visible = True
         Else
